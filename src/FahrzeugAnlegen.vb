@@ -61,6 +61,11 @@ Inherits IntraSell_Net_Base.AbstractForm
 
     Private Sub Speichern(sender As Object, e As EventArgs)
         Try
+            ' Validate pushes the focused control's pending text into the binding before the row
+            ' changes below refresh the controls. EndEdit then commits the row, so Update does not
+            ' miss the last edit.
+            Me.Validate()
+
             ' create new ID
             Dim row As Fahrzeuge.DsFahrzeuge.fahrzeugRow = ParentBindingNavigator.BindingSource.Current.Row
             ' ID and KundeIDNR are set before EndEdit and Update so both values are in the row
@@ -68,9 +73,6 @@ Inherits IntraSell_Net_Base.AbstractForm
             row.ID = NextId("fahrzeug", "Id", "", True)
             row.KundeIDNR = KundenIDNR
 
-            ' Validate pushes the focused control's pending text into the binding. EndEdit then
-            ' commits the row, so Update does not miss the last edit.
-            Me.Validate()
             Me.ParentBindingNavigator.BindingSource.EndEdit()
             Me.FahrzeugTableAdapter.Update(Me.DsFahrzeuge)
         Catch ex As Exception
@@ -80,7 +82,7 @@ Inherits IntraSell_Net_Base.AbstractForm
 
     Friend Sub Filter(filter As String)
         Try
-            cbKundeIDNR.SelectedItem = KundenIDNR
+            cbKundeIDNR.SelectedValue = KundenIDNR
             Me.FahrzeugBindingSource.Filter = filter
         Catch ex As Exception
             HandleAppError(ex)
@@ -117,7 +119,7 @@ Inherits IntraSell_Net_Base.AbstractForm
             ' Current is Nothing when a filter leaves no rows.
             If FahrzeugBindingSource.Current IsNot Nothing Then
                 If Not IsDBNull(FahrzeugBindingSource.Current.Row.KundeIDNR) Then
-                    cbKundeIDNR.SelectedItem = FahrzeugBindingSource.Current.Row.KundeIDNR
+                    cbKundeIDNR.SelectedValue = FahrzeugBindingSource.Current.Row.KundeIDNR
 
                 End If
             End If

@@ -1,0 +1,12 @@
+CREATE TABLE IF NOT EXISTS fahrzeug (
+  ID INT NOT NULL PRIMARY KEY,
+  KundeIDNR INT NULL,
+  Marke VARCHAR(100) NULL,
+  Modell VARCHAR(100) NULL,
+  FIN VARCHAR(50) NULL,
+  Motorcode VARCHAR(50) NULL,
+  KMStand INT NULL,
+  Zulassungsdatum DATE NOT NULL,
+  Kennzeichen VARCHAR(20) NULL,
+  Notiz TEXT NULL
+);
