@@ -78,8 +78,12 @@ Namespace Global.IntraSell_Net_Base
         End Function
 
         ' Mono's BindingSource.AddNew stays on the current row; as on .NET, the new row becomes current.
+        ' The derived form places the close button for the host's larger base form; here it goes to
+        ' the top right corner.
         Protected Overrides Sub OnLoad(e As EventArgs)
             MyBase.OnLoad(e)
+            ButtonSchliessen.Location = New Drawing.Point(ClientSize.Width - ButtonSchliessen.Width - 12, ParentBindingNavigator.Bottom + 12)
+            ButtonSchliessen.Anchor = AnchorStyles.Top Or AnchorStyles.Right
             Dim bs = ParentBindingNavigator.BindingSource
             If bs IsNot Nothing Then
                 AddHandler bs.ListChanged, Sub(sender, args)

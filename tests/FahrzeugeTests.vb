@@ -25,10 +25,12 @@ Public Class FahrzeugeTests
         Console.SetError(New StreamWriter(Console.OpenStandardError()) With {.AutoFlush = True})
     End Sub
 
-    Private Shared Function Ausfuehren(sql As String) As Object
+    Private Shared Function Ausfuehren(sql As String, Optional wert As Object = Nothing) As Object
         Using conn As New MySqlConnection(Configuration.ConfigurationManager.AppSettings("intrasell_daten_2_ConnectionString"))
             conn.Open()
-            Return New MySqlCommand(sql, conn).ExecuteScalar()
+            Dim cmd As New MySqlCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@wert", wert)
+            Return cmd.ExecuteScalar()
         End Using
     End Function
 
@@ -63,10 +65,6 @@ Public Class FahrzeugeTests
         Return f.DataGridView1.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(f.ModellDataGridViewTextBoxColumn.Index).Value)).ToArray()
     End Function
 
-    Private Shared Function Gespeichert(where As String) As Object
-        Return Ausfuehren("select concat_ws('|', ID, KundeIDNR, Marke, Modell, FIN, Motorcode, KMStand, Zulassungsdatum, Kennzeichen, Notiz) from fahrzeug where " & where)
-    End Function
-
     <Fact>
     Public Sub Oeffnen_FuelltRasterKomboUndZeigtSchwebendesFenster()
         Dim f = Oeffnen()
@@ -93,7 +91,8 @@ Public Class FahrzeugeTests
         Tippen(f, f.TextBoxNotiz, "neu")
         f.BindingNavigatorSaveItem.PerformClick()
 
-        Assert.Equal("5|3|Opel|Astra|W0L5|Z16|4200|2021-05-04|M-GH 5|neu", Gespeichert("Marke = 'Opel'"))
+        Assert.Equal("5|3|Opel|Astra|W0L5|Z16|4200|2021-05-04|M-GH 5|neu", Ausfuehren(
+            "select concat_ws('|', ID, KundeIDNR, Marke, Modell, FIN, Motorcode, KMStand, Zulassungsdatum, Kennzeichen, Notiz) from fahrzeug where Marke = @wert", "Opel"))
         Assert.Contains("Astra", Modelle(Oeffnen()))
     End Sub
 
@@ -102,7 +101,7 @@ Public Class FahrzeugeTests
         Dim f = Oeffnen()
         Tippen(f, f.TextBoxModell, "Golf GTI")
         f.BindingNavigatorSaveItem.PerformClick()
-        Assert.Equal("Golf GTI", Ausfuehren("select Modell from fahrzeug where FIN = 'WVW1'"))
+        Assert.Equal("Golf GTI", Ausfuehren("select Modell from fahrzeug where FIN = @wert", "WVW1"))
     End Sub
 
     <Fact>
@@ -112,7 +111,7 @@ Public Class FahrzeugeTests
         f.BindingNavigatorSaveItem.PerformClick()
         Assert.Contains("Data too long", fehler.ToString())
         Assert.False(f.IsDisposed)
-        Assert.Equal("M-AB 1", Ausfuehren("select Kennzeichen from fahrzeug where FIN = 'WVW1'"))
+        Assert.Equal("M-AB 1", Ausfuehren("select Kennzeichen from fahrzeug where FIN = @wert", "WVW1"))
     End Sub
 
     <Fact>
@@ -169,7 +168,7 @@ Public Class FahrzeugeTests
         Assert.Equal(3, neu.cbKundeIDNR.SelectedValue)
         Tippen(neu, neu.TextBoxMarke, "Skoda")
         neu.BindingNavigatorSaveItem.PerformClick()
-        Assert.Equal("3", Ausfuehren("select KundeIDNR from fahrzeug where Marke = 'Skoda'").ToString())
+        Assert.Equal("3", Ausfuehren("select KundeIDNR from fahrzeug where Marke = @wert", "Skoda").ToString())
         KundeWaehlen(neu, 3)
         Assert.Equal({"Skoda /  / "}, Knoepfe().Select(Function(b) b.Text))
     End Sub
