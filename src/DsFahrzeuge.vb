@@ -31,7 +31,7 @@ Partial Public Class DsFahrzeuge
             Me.Columns.Add("FIN", GetType(String))
             Me.Columns.Add("Motorcode", GetType(String))
             Me.Columns.Add("KMStand", GetType(Integer))
-            Me.Columns.Add("Zulassungsdatum", GetType(Date)).DefaultValue = Date.Today
+            Me.Columns.Add("Zulassungsdatum", GetType(Date))
             Me.Columns.Add("Kennzeichen", GetType(String))
             Me.Columns.Add("Notiz", GetType(String))
         End Sub

@@ -6,7 +6,7 @@ CREATE TABLE IF NOT EXISTS fahrzeug (
   FIN VARCHAR(50) NULL,
   Motorcode VARCHAR(50) NULL,
   KMStand INT NULL,
-  Zulassungsdatum DATE NOT NULL,
+  Zulassungsdatum DATE NULL,
   Kennzeichen VARCHAR(20) NULL,
   Notiz TEXT NULL
 );

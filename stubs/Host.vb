@@ -77,10 +77,12 @@ Namespace Global.IntraSell_Net_Base
             Return True
         End Function
 
-        ' Mono's BindingSource.AddNew stays on the current row; as on .NET, the new row becomes current.
-        ' The derived form places the close button for the host's larger base form; here it goes to
-        ' the top right corner.
+        ' Mono drops the formattingEnabled of a Binding's constructor; as on .NET, a null the control
+        ' can't show leaves it as it is, and empty text is stored as null. Mono's BindingSource.AddNew
+        ' stays on the current row; as on .NET, the new row becomes current. The derived form places
+        ' the close button for the host's larger base form; here it goes to the top right corner.
         Protected Overrides Sub OnLoad(e As EventArgs)
+            FormatierungEin(Me)
             MyBase.OnLoad(e)
             ButtonSchliessen.Location = New Drawing.Point(ClientSize.Width - ButtonSchliessen.Width - 12, ParentBindingNavigator.Bottom + 12)
             ButtonSchliessen.Anchor = AnchorStyles.Top Or AnchorStyles.Right
@@ -90,6 +92,18 @@ Namespace Global.IntraSell_Net_Base
                                                If args.ListChangedType = ComponentModel.ListChangedType.ItemAdded Then bs.Position = args.NewIndex
                                            End Sub
             End If
+        End Sub
+
+        Private Sub FormatierungEin(control As Control)
+            For Each b As Binding In control.DataBindings
+                b.FormattingEnabled = True
+                AddHandler b.Parse, Sub(sender, args)
+                                        If "".Equals(args.Value) AndAlso args.DesiredType IsNot GetType(String) Then args.Value = DBNull.Value
+                                    End Sub
+            Next
+            For Each kind As Control In control.Controls
+                FormatierungEin(kind)
+            Next
         End Sub
     End Class
 

@@ -11,7 +11,7 @@ Public Class FahrzeugeTests
     Public Sub New()
         Ausfuehren("delete from fahrzeug;
             insert into fahrzeug (ID, KundeIDNR, Marke, Modell, FIN, Motorcode, KMStand, Zulassungsdatum, Kennzeichen, Notiz) values
-            (1, 1, 'VW', 'Golf', 'WVW1', 'CAX', 120000, '2015-03-01', 'M-AB 1', '50% angezahlt'),
+            (1, 1, 'VW', 'Golf', 'WVW1', 'CAX', NULL, NULL, 'M-AB 1', '50% angezahlt'),
             (2, 1, 'VW', 'Golf Variant', 'WVW2', 'CBA', 80000, '2018-06-01', 'M-AB 2', 'Reifen [A]'),
             (3, 2, 'Audi', 'A4', 'WAU3', 'CDN', 60000, '2019-09-01', 'M-CD 3', 'O''Neil'),
             (4, 2, 'Ford', 'Transit', 'WF04', 'QWA', 500, '2024-01-01', 'M-EF 4', '500 km')")
