@@ -1,5 +1,7 @@
 ' Stand-in for the host program's libraries, which are not to be had: only the members that the
 ' Fahrzeuge forms call. Data access does real work on MariaDB; the host's UI services are plain.
+Imports MySqlConnector
+
 Namespace Global.IntraSell_DLL
 
     Public Class ClassSettings

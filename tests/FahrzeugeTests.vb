@@ -1,5 +1,6 @@
 Imports System.IO
 Imports Fahrzeuge
+Imports MySqlConnector
 Imports IntraSell_Net_Base
 
 ' Runs the jobs through the forms as the host program joins them, on the test database.
