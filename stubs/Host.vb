@@ -79,15 +79,14 @@ Namespace Global.IntraSell_Net_Base
             Return True
         End Function
 
-        ' Mono drops the formattingEnabled of a Binding's constructor; as on .NET, a null the control
-        ' can't show leaves it as it is, and empty text is stored as null. Mono's BindingSource.AddNew
-        ' stays on the current row; as on .NET, the new row becomes current. The derived form places
-        ' the close button for the host's larger base form; here it goes to the top right corner.
         Protected Overrides Sub OnLoad(e As EventArgs)
             FormatierungEin(Me)
             MyBase.OnLoad(e)
+            ' The derived form places the close button for the host's larger base form; here it goes
+            ' to the top right corner.
             ButtonSchliessen.Location = New Drawing.Point(ClientSize.Width - ButtonSchliessen.Width - 12, ParentBindingNavigator.Bottom + 12)
             ButtonSchliessen.Anchor = AnchorStyles.Top Or AnchorStyles.Right
+            ' Mono's BindingSource.AddNew stays on the current row; as on .NET, the new row becomes current.
             Dim bs = ParentBindingNavigator.BindingSource
             If bs IsNot Nothing Then
                 AddHandler bs.ListChanged, Sub(sender, args)
@@ -96,6 +95,8 @@ Namespace Global.IntraSell_Net_Base
             End If
         End Sub
 
+        ' Mono drops the formattingEnabled of a Binding's constructor; as on .NET, a null the control
+        ' can't show leaves it as it is, and empty text is stored as null.
         Private Sub FormatierungEin(control As Control)
             For Each b As Binding In control.DataBindings
                 b.FormattingEnabled = True
