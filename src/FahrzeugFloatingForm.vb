@@ -14,9 +14,18 @@ Public Class FahrzeugFloatingForm
         End Try
     End Sub
 
+    ' A closed window stops following the customer, so the global event doesn't hold it.
+    Private Sub FahrzeugFloatingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        RemoveHandler KundenIDNRChanged, AddressOf ModuleGlobals_KundenIDNRChanged
+    End Sub
+
     Private Sub ModuleGlobals_KundenIDNRChanged(KundenIDNR As Integer)
         Try
-            ' This also removes the designer button, so only the buttons built below remain.
+            ' This also removes the designer button, so only the buttons built below remain. The
+            ' removed buttons are disposed, so their handles don't pile up.
+            For i = FlowLayoutPanel1.Controls.Count - 1 To 0 Step -1
+                FlowLayoutPanel1.Controls(i).Dispose()
+            Next
             FlowLayoutPanel1.Controls.Clear()
             Dim dt As DataTable = OpenRecordsetInMemory("select * from fahrzeug where kundeIdnr=" & KundenIDNR)
             Dim bt As Button
@@ -29,11 +38,9 @@ Public Class FahrzeugFloatingForm
                 For Each F In dt.Rows
                     bt = NewButton()
                     bt.Text = F("Marke") & " / " & F("Modell") & " / " & F("Kennzeichen")
-                    ' The tag becomes the filter that FahrzeugAnsehenKunde passes on. Modell is
-                    ' matched as a substring, so Modell "Golf" gives "Modell like '%Golf%' and
-                    ' KundeIDNR=42", and every vehicle of that customer with "Golf" in its model
-                    ' is listed.
-                    bt.Tag = $"Modell like '%{F("Modell")}%' and KundeIDNR={IntraSell_Net_Base.ModuleGlobals.KundenIDNR}"
+                    ' The tag becomes the filter that FahrzeugAnsehenKunde passes on, such as
+                    ' "ID=7 and KundeIDNR=42", so only this button's vehicle is listed.
+                    bt.Tag = $"ID={F("ID")} and KundeIDNR={IntraSell_Net_Base.ModuleGlobals.KundenIDNR}"
                     AddHandler bt.Click, AddressOf FahrzeugAnsehenKunde
                 Next
             End If

@@ -88,8 +88,11 @@ Public Class FahrzeugeTests
         f.ActiveControl = f.DateTimePicker1
         f.DateTimePicker1.Value = #2021-05-04#
         Tippen(f, f.TextBoxKennzeichen, "M-GH 5")
-        KundeWaehlen(f, 3)
+        KundeWaehlen(f, 1)
         Tippen(f, f.TextBoxNotiz, "neu")
+        ' The customer is changed once more, and saved while the combo still has the focus.
+        f.ActiveControl = f.cbKundeIDNR
+        f.cbKundeIDNR.SelectedValue = 3
         f.BindingNavigatorSaveItem.PerformClick()
 
         Assert.Equal("5|3|Opel|Astra|W0L5|Z16|4200|2021-05-04|M-GH 5|neu", Ausfuehren(
@@ -150,6 +153,12 @@ Public Class FahrzeugeTests
         Assert.Equal({"VW / Golf / M-AB 1", "VW / Golf Variant / M-AB 2"}, Knoepfe().Select(Function(b) b.Text))
         KundeWaehlen(f, 3)
         Assert.Equal({"Fahrzeug für Kunde 3 anlegen"}, Knoepfe().Select(Function(b) b.Text))
+        ' A closed floating window no longer follows the customer.
+        Dim geschlossen = Schwebend()
+        geschlossen.Close()
+        KundeWaehlen(f, 1)
+        Assert.Empty(geschlossen.FlowLayoutPanel1.Controls)
+        Assert.Equal("", fehler.ToString())
     End Sub
 
     <Fact>
