@@ -31,7 +31,7 @@ Inherits IntraSell_Net_Base.AbstractForm
             Me.FahrzeugTableAdapter.Fill(Me.DsFahrzeuge.fahrzeug)
 
             'ButtonSchliessen: klick
-            AddHandler ButtonSchliessen.Click, AddressOf FromSchliessen
+            AddHandler ButtonSchliessen.Click, AddressOf FormSchliessen
 
             'SpeichernToolStripButton: click
             AddHandler BindingNavigatorSaveItem.Click, AddressOf Speichern
@@ -51,7 +51,7 @@ Inherits IntraSell_Net_Base.AbstractForm
         End Try
     End Sub
 
-    Private Sub FromSchliessen(sender As Object, e As EventArgs)
+    Private Sub FormSchliessen(sender As Object, e As EventArgs)
         Try
             Me.Close()
         Catch ex As Exception
