@@ -16,6 +16,8 @@ Public Class FahrzeugeTests
             (2, 1, 'VW', 'Golf Variant', 'WVW2', 'CBA', 80000, '2018-06-01', 'M-AB 2', 'Reifen [A]'),
             (3, 2, 'Audi', 'A4', 'WAU3', 'CDN', 60000, '2019-09-01', 'M-CD 3', 'O''Neil'),
             (4, 2, 'Ford', 'Transit', 'WF04', 'QWA', 500, '2024-01-01', 'M-EF 4', '500 km')")
+        ' Mono's Windows Forms writes its own X setup notes to standard error; they come before the test watches it.
+        Dim bildschirm = Screen.PrimaryScreen
         Console.SetError(fehler)
     End Sub
 
